@@ -1,6 +1,6 @@
 Public Class Form1
 
-    Private Sub Form1_SizeChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.SizeChanged
+    Private Sub Form1_SizeChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.SizeChanged, Me.Load
         'Change the size of the picture box when the form is resized
         picRuller.Height = Me.Height - 60
         picRuller.Width = Me.Width - 112
