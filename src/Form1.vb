@@ -18,8 +18,7 @@ Public Class Form1
     Private Sub btnSet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSet.Click
         'Check the values put by the user
         Dim intError, intWidth, intHeight As Int32
-        ' This local shadows the form's Width property, so Me.Width is needed for the form itself.
-        Dim Width As Int16
+        Dim intPass As Int16
 
         Try
             ' CInt throws on empty or non-numeric text, which the Catch reports.
@@ -48,9 +47,9 @@ Public Class Form1
         intHeight = CInt(CDbl(txtHeight.Text) + 60)
 
         'Change the size of the application
-        While Width <> 2
-            ' Width starts at 0, so this body runs exactly twice.
-            Width = Width + 1S
+        While intPass <> 2
+            ' intPass starts at 0, so this body runs exactly twice.
+            intPass = intPass + 1S
             Me.Height = intHeight
             Me.Width = intWidth
         End While
